@@ -2,15 +2,16 @@ Public Class Form1
     Public Property FileSource As String
     Private Sub OpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenToolStripMenuItem.Click
         OF0.ShowDialog()
+        KapatToolStripMenuItem_Click(sender, e)
         'Reading an account file.
         'It will look like this
         'account_id: , account_password: , account_type:
         'Each line is checked for these words and its value is shown.
         Try
-            ' If the read fails, FileSource keeps the previous file's text, and that text is
-            ' parsed again below.
+            ' If the read fails, FileSource is emptied, so no earlier file's values show.
             FileSource = My.Computer.FileSystem.ReadAllText(OF0.FileName)
         Catch ex As Exception
+            FileSource = ""
             Refresh()
         End Try
         Dim FakeTextBox As New TextBox
@@ -18,12 +19,11 @@ Public Class Form1
         FakeTextBox.Text = FileSource
         Dim tarqQosa As New ListBox
         tarqQosa.Items.AddRange(FakeTextBox.Lines)
-        ' Labels are not reset first, so a key missing from the new file keeps its old value; a
-        ' repeated key overwrites, last line wins.
+        ' Labels were reset above, as Kapat does; a repeated key overwrites, last line wins.
         For i = 0 To tarqQosa.Items.Count - 1
             Dim c As String = CStr(tarqQosa.Items(i))
-            ' Split on single spaces: "account_id: ab cd" gives "ab" only.
-            Dim splitste() = Split(c, " ")
+            ' Split at the first space only: "account_id: ab cd" gives "ab cd".
+            Dim splitste() = Split(c, " ", 2)
 
             ' The key must be the first word, exact case, with a space after the colon.
             If splitste(0) = "account_id:" Then

@@ -90,4 +90,19 @@ Public Class FormTests
         Yeni(New Form1(), path, DialogResult.Cancel)
         Assert.False(IO.File.Exists(path))
     End Sub
+
+    <Fact>
+    Public Sub Ac_ShowsOnlyTheOpenedFilesValues()
+        Dim form As New Form1()
+        Dim first = TempAccount()
+        IO.File.WriteAllLines(first, {"account_id: ab cd", "baska bir satir", "account_password: pw", "account_type: admin"})
+        Open(form, first)
+        Assert.Equal({"Hesap ID : ab cd", "Hesap Sifresi : pw", "Hesap Türü : admin"}, Labels(form))
+        Dim second = TempAccount()
+        IO.File.WriteAllLines(second, {"account_id: z", "account_password:"})
+        Open(form, second)
+        Assert.Equal({"Hesap ID : z", "Hesap Sifresi : ", "Hesap Türü : "}, Labels(form))
+        Open(form, TempAccount())
+        Assert.Equal({"Hesap ID : ", "Hesap Sifresi : ", "Hesap Türü : "}, Labels(form))
+    End Sub
 End Class
