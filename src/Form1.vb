@@ -17,22 +17,22 @@ Public Class Form1
         Dim FakeTextBox As New TextBox
         FakeTextBox.Multiline = True
         FakeTextBox.Text = FileSource
-        Dim tarqQosa As New ListBox
-        tarqQosa.Items.AddRange(FakeTextBox.Lines)
+        Dim LineList As New ListBox
+        LineList.Items.AddRange(FakeTextBox.Lines)
         ' Labels were reset above, as Kapat does; a repeated key overwrites, last line wins.
-        For i = 0 To tarqQosa.Items.Count - 1
-            Dim c As String = CStr(tarqQosa.Items(i))
+        For i = 0 To LineList.Items.Count - 1
+            Dim c As String = CStr(LineList.Items(i))
             ' Split at the first space only: "account_id: ab cd" gives "ab cd".
-            Dim splitste() = Split(c, " ", 2)
+            Dim Parts() = Split(c, " ", 2)
 
             ' The key must be the first word, exact case, with a space after the colon.
-            If splitste(0) = "account_id:" Then
+            If Parts(0) = "account_id:" Then
                 'first part
                 'look for information
                 Try
                     Label1.Text = "Hesap ID : "
-                    ' With no value, splitste(1) throws; the label keeps just its prefix.
-                    Label1.Text = Label1.Text + splitste(1)
+                    ' With no value, Parts(1) throws; the label keeps just its prefix.
+                    Label1.Text = Label1.Text + Parts(1)
                     'succesfuly got the account Id
                 Catch ex As Exception
                     Refresh()
@@ -40,12 +40,12 @@ Public Class Form1
 
             End If
 
-            If splitste(0) = "account_password:" Then
+            If Parts(0) = "account_password:" Then
                 'look for information
                 Try
                     'Then look for account password
                     Label2.Text = "Hesap Sifresi : "
-                    Label2.Text = Label2.Text + splitste(1)
+                    Label2.Text = Label2.Text + Parts(1)
 
                 Catch ex As Exception
                     Refresh()
@@ -54,11 +54,11 @@ Public Class Form1
             End If
 
 
-            If splitste(0) = "account_type:" Then
+            If Parts(0) = "account_type:" Then
                 'look for information
                 Try
                     Label3.Text = "Hesap Türü : "
-                    Label3.Text = Label3.Text + splitste(1)
+                    Label3.Text = Label3.Text + Parts(1)
 
                 Catch ex As Exception
                     Refresh()
